@@ -1,0 +1,383 @@
+Partial Public Class HowlingAbyss
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' The cost is set before TotalCostCalc so the new item is counted. For example, with 20 gold
+    ''' left, adding 35 gives -15 and the pick is rejected. The ID is set only when the budget
+    ''' holds, so a rejected pick never reaches the output.
+    ''' </summary>
+    Private Sub HPpot5Box_CheckedChanged(sender As Object, e As EventArgs)
+        If HPpot5Box.Checked = True Then
+            HPpot5Cost = 35
+            TotalCostCalc()
+            If GoldRemainingNumb < 0 Then
+                Form2.Show()
+                HPpot5Cost = 0
+                HPpot5Box.Checked = False
+            Else
+                HPpot5ID = "2003"
+                goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString
+            End If
+        Else
+            HPpot5Cost = 0
+            ' "nil" is written unquoted, so the script sees no item in this slot.
+            HPpot5ID = "nil"
+            TotalCostCalc()
+            goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString
+        End If
+    End Sub
+    Private Sub MPpot1Box_CheckedChanged(sender As Object, e As EventArgs)
+        If MPpot1Box.Checked = True Then
+            MPpot1Cost = 35
+            TotalCostCalc()
+            If GoldRemainingNumb < 0 Then
+                Form2.Show()
+                MPpot1Cost = 0
+                MPpot1Box.Checked = False
+            Else
+                MPpot1ID = "2004"
+                goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString
+            End If
+        Else
+            MPpot1Cost = 0
+            MPpot1ID = "nil"
+            TotalCostCalc()
+            goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString
+        End If
+    End Sub
+    Private Sub MPpot2Box_CheckedChanged(sender As Object, e As EventArgs)
+        If MPpot2Box.Checked = True Then
+            MPpot2Cost = 35
+            TotalCostCalc()
+            If GoldRemainingNumb < 0 Then
+                Form2.Show()
+                MPpot2Cost = 0
+                MPpot2Box.Checked = False
+            Else
+                MPpot2ID = "2004"
+                goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString
+            End If
+        Else
+            MPpot2Cost = 0
+            MPpot2ID = "nil"
+            TotalCostCalc()
+            goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString
+        End If
+    End Sub
+    Private Sub MPpot3Box_CheckedChanged(sender As Object, e As EventArgs)
+        If MPpot3Box.Checked = True Then
+            MPpot3Cost = 35
+            TotalCostCalc()
+            If GoldRemainingNumb < 0 Then
+                Form2.Show()
+                MPpot3Cost = 0
+                MPpot3Box.Checked = False
+            Else
+                MPpot3ID = "2004"
+                goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString
+            End If
+        Else
+            MPpot3Cost = 0
+            MPpot3ID = "nil"
+            TotalCostCalc()
+            goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString
+        End If
+    End Sub
+    ''' <summary>
+    ''' All potion slots share the same cost and the same ID per kind. Each box is a separate slot,
+    ''' so checking two boxes buys two potions.
+    ''' </summary>
+    Private Sub MPpot4Box_CheckedChanged(sender As Object, e As EventArgs) Handles MPpot4Box.CheckedChanged
+        If MPpot4Box.Checked = True Then
+            MPpot4Cost = 35
+            TotalCostCalc()
+            If GoldRemainingNumb < 0 Then
+                Form2.Show()
+                ' The cost is cleared before the box is unchecked. Unchecking raises
+                ' CheckedChanged again, and the Else branch then recomputes the total without this
+                ' item.
+                MPpot4Cost = 0
+                ' This re-entry also sets the ID to "nil" and refreshes the label, so this branch
+                ' does no label update of its own.
+                MPpot4Box.Checked = False
+            Else
+                MPpot4ID = "2004"
+                goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString
+            End If
+        Else
+            MPpot4Cost = 0
+            MPpot4ID = "nil"
+            TotalCostCalc()
+            goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString
+        End If
+    End Sub
+    Private Sub MPpot5Box_CheckedChanged(sender As Object, e As EventArgs) Handles MPpot5Box.CheckedChanged
+        If MPpot5Box.Checked = True Then
+            MPpot5Cost = 35
+            TotalCostCalc()
+            If GoldRemainingNumb < 0 Then
+                Form2.Show()
+                MPpot5Cost = 0
+                MPpot5Box.Checked = False
+            Else
+                MPpot5ID = "2004"
+                goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString
+            End If
+        Else
+            MPpot5Cost = 0
+            MPpot5ID = "nil"
+            TotalCostCalc()
+            goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString
+        End If
+    End Sub
+    ''' <summary>
+    ''' The parameter is untyped, so Checked is looked up at run time and any control with that
+    ''' property works. Setting Checked raises that box's CheckedChanged, so clicking an item
+    ''' picture goes through the same budget check as clicking the box.
+    ''' </summary>
+    Sub checkShit(stuff)
+        If stuff.checked = True Then
+            stuff.checked = False
+        Else
+            stuff.checked = True
+        End If
+    End Sub
+    Private Sub Horn_Click(sender As Object, e As EventArgs) Handles Horn.Click
+        checkShit(HornBox)
+    End Sub
+    Private Sub RelicUp_Click(sender As Object, e As EventArgs) Handles RelicUp.Click
+        checkShit(RelicUpBox)
+    End Sub
+    Private Sub AncientUp_Click(sender As Object, e As EventArgs) Handles AncientUp.Click
+        checkShit(AncientUpBox)
+    End Sub
+    Private Sub Silverfang_Click(sender As Object, e As EventArgs) Handles Silverfang.Click
+        checkShit(SilverfangBox)
+    End Sub
+    Private Sub Kindlegem_Click(sender As Object, e As EventArgs) Handles Kindlegem.Click
+        checkShit(KindlegemBox)
+    End Sub
+    Private Sub Avarice_Click(sender As Object, e As EventArgs) Handles Avarice.Click
+        checkShit(AvariceBox)
+    End Sub
+    Private Sub Codex_Click(sender As Object, e As EventArgs) Handles Codex.Click
+        checkShit(CodexB)
+    End Sub
+    Private Sub Tear_Click(sender As Object, e As EventArgs) Handles Tear.Click
+        checkShit(TearBox)
+    End Sub
+    Private Sub Zeal_Click(sender As Object, e As EventArgs) Handles Zeal.Click
+        checkShit(ZealBox)
+    End Sub
+    Private Sub Sheen_Click(sender As Object, e As EventArgs) Handles Sheen.Click
+        checkShit(SheenBox)
+    End Sub
+    Private Sub Phage_Click(sender As Object, e As EventArgs) Handles Phage.Click
+        checkShit(PhageBox)
+    End Sub
+    Private Sub Seek_Click(sender As Object, e As EventArgs) Handles Seek.Click
+        checkShit(SeekBox)
+    End Sub
+    Private Sub Revolver_Click(sender As Object, e As EventArgs) Handles Revolver.Click
+        checkShit(RevolverBox)
+    End Sub
+    Private Sub Lifesteal_Click(sender As Object, e As EventArgs) Handles Lifesteal.Click
+        checkShit(LifestealBox)
+    End Sub
+    Private Sub Brutalizer_Click(sender As Object, e As EventArgs) Handles Brutalizer.Click
+        checkShit(BrutalizerBox)
+    End Sub
+    Private Sub Lantern_Click(sender As Object, e As EventArgs) Handles Lantern.Click
+        checkShit(LanternBox)
+    End Sub
+    Private Sub Hexdrinker_Click(sender As Object, e As EventArgs) Handles Hexdrinker.Click
+        checkShit(HexdrinkerBox)
+    End Sub
+    Private Sub Stinger_Click(sender As Object, e As EventArgs) Handles Stinger.Click
+        checkShit(StingerBox)
+    End Sub
+    Private Sub Chalice_Click(sender As Object, e As EventArgs) Handles Chalice.Click
+        checkShit(ChaliceBox)
+    End Sub
+    Private Sub Armor_Click(sender As Object, e As EventArgs) Handles Armor.Click
+        checkShit(ArmorBox)
+    End Sub
+    Private Sub Idol_Click(sender As Object, e As EventArgs) Handles Idol.Click
+        checkShit(IdolBox)
+    End Sub
+    Private Sub Jungle_Click(sender As Object, e As EventArgs) Handles Jungle.Click
+        checkShit(JungleBox)
+    End Sub
+    Private Sub Berserker_Click(sender As Object, e As EventArgs) Handles Berserker.Click
+        checkShit(BerserkerBox)
+    End Sub
+    Private Sub Swiftness_Click(sender As Object, e As EventArgs) Handles Swiftness.Click
+        checkShit(SwiftnessBox)
+    End Sub
+    Private Sub Sorcerer_Click(sender As Object, e As EventArgs) Handles Sorcerer.Click
+        checkShit(SorcererBox)
+    End Sub
+    Private Sub Ninja_Click(sender As Object, e As EventArgs) Handles Ninja.Click
+        checkShit(NinjaBox)
+    End Sub
+    Private Sub Mercury_Click(sender As Object, e As EventArgs) Handles Mercury.Click
+        checkShit(MercuryBox)
+    End Sub
+    Private Sub Mobility_Click(sender As Object, e As EventArgs) Handles Mobility.Click
+        checkShit(MobilityBox)
+    End Sub
+    Private Sub Ionian_Click(sender As Object, e As EventArgs) Handles Ionian.Click
+        checkShit(IonianBox)
+    End Sub
+    Private Sub Boots_Click(sender As Object, e As EventArgs) Handles Boots.Click
+        checkShit(BootsBox)
+    End Sub
+    Private Sub Shield_Click(sender As Object, e As EventArgs) Handles Shield.Click
+        checkShit(ShieldBox)
+    End Sub
+    Private Sub Blade_Click(sender As Object, e As EventArgs) Handles Blade.Click
+        checkShit(BladeBox)
+    End Sub
+    Private Sub Ring_Click(sender As Object, e As EventArgs) Handles Ring.Click
+        checkShit(RingBox)
+    End Sub
+    Private Sub Sword_Click(sender As Object, e As EventArgs) Handles Sword.Click
+        checkShit(SwordBox)
+    End Sub
+    Private Sub Amp_Click(sender As Object, e As EventArgs) Handles Amp.Click
+        checkShit(AmpBox)
+    End Sub
+    Private Sub Oracle_Click(sender As Object, e As EventArgs) Handles Oracle.Click
+        checkShit(OracleBox)
+    End Sub
+    Private Sub HPelixir_Click(sender As Object, e As EventArgs) Handles HPelixir.Click
+        checkShit(HPelixirBox)
+    End Sub
+    Private Sub MPelixir_Click(sender As Object, e As EventArgs) Handles MPelixir.Click
+        checkShit(MPelixirBox)
+    End Sub
+    Private Sub HPpot1_Click(sender As Object, e As EventArgs) Handles HPpot1.Click
+        checkShit(HPpot1Box)
+    End Sub
+    Private Sub HPpot2_Click(sender As Object, e As EventArgs) Handles HPpot2.Click
+        checkShit(HPpot2Box)
+    End Sub
+    Private Sub HPpot3_Click(sender As Object, e As EventArgs)
+        checkShit(HPpot3Box)
+    End Sub
+    Private Sub HPpot4_Click(sender As Object, e As EventArgs)
+        checkShit(HPpot4Box)
+    End Sub
+    Private Sub HPpot5_Click(sender As Object, e As EventArgs)
+        checkShit(HPpot5Box)
+    End Sub
+    Private Sub MPpot1_Click(sender As Object, e As EventArgs)
+        checkShit(MPpot1Box)
+    End Sub
+    Private Sub MPpot2_Click(sender As Object, e As EventArgs)
+        checkShit(MPpot2Box)
+    End Sub
+    Private Sub MPpot3_Click(sender As Object, e As EventArgs)
+        checkShit(MPpot3Box)
+    End Sub
+    Private Sub MPpot4_Click(sender As Object, e As EventArgs) Handles MPpot4.Click
+        checkShit(MPpot4Box)
+    End Sub
+    Private Sub MPpot5_Click(sender As Object, e As EventArgs) Handles MPpot5.Click
+        checkShit(MPpot5Box)
+    End Sub
+    ''' <summary>
+    ''' When a radio button is unchecked it also raises CheckedChanged. Only the button being
+    ''' checked writes the values, so the order of the two events does not matter.
+    ''' </summary>
+    Private Sub BlueFountain_CheckedChanged(sender As Object, e As EventArgs)
+        If BlueFountain.Checked = True Then
+            ' The fountain spots write expressions, not numbers. The script evaluates them, so the
+            ' start is wherever the hero stands. The other spots use fixed coordinates.
+            positionx = "myHero.x"
+            positiony = "myHero.y"
+            team = "blue"
+        End If
+    End Sub
+    Private Sub BlueTower_CheckedChanged(sender As Object, e As EventArgs)
+        If BlueTower.Checked = True Then
+            positionx = "5085"
+            positiony = "5085"
+            team = "blue"
+        End If
+    End Sub
+    Private Sub BlueBush_CheckedChanged(sender As Object, e As EventArgs)
+        If BlueBush.Checked = True Then
+            positionx = "5980"
+            positiony = "6455"
+            team = "blue"
+        End If
+    End Sub
+    Private Sub PurpleBush_CheckedChanged(sender As Object, e As EventArgs)
+        If PurpleBush.Checked = True Then
+            positionx = "6390"
+            positiony = "6835"
+            ' Purple spots are stored as team "red". The script is given only these two team
+            ' names.
+            team = "red"
+        End If
+    End Sub
+    Private Sub PurpleTower_CheckedChanged(sender As Object, e As EventArgs)
+        If PurpleTower.Checked = True Then
+            positionx = "7615"
+            positiony = "7615"
+            team = "red"
+        End If
+    End Sub
+    Private Sub PurpleFountain_CheckedChanged(sender As Object, e As EventArgs)
+        If PurpleFountain.Checked = True Then
+            positionx = "myHero.x"
+            positiony = "myHero.y"
+            team = "red"
+        End If
+    End Sub
+    Private Sub Version_Click(sender As Object, e As EventArgs) Handles Version.Click
+        Process.Start("http://botoflegends.com/forum/topic/19526-fssfast-strategic-start/")
+    End Sub
+    Private Sub MetroButton1_Click(sender As Object, e As EventArgs) Handles MetroButton1.Click
+        Dim output As String
+        ' The file goes under the user's roaming application data folder. Each save replaces the
+        ' whole file, because append is False.
+        Dim SavePath As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\Bol\FSS.txt"
+        ' This builds a table literal in the script's syntax. positionx goes under X and positiony
+        ' under Z. team and Delay are quoted strings. Spell and the item IDs are unquoted, so the
+        ' script resolves them itself. The slots item1 to item48 are fixed positions: changing an
+        ' item's slot or adding an item means the script's reading of the table has to match.
+        output = "return {X = " & positionx & ", Z = " & positiony & ", team = '" & team & "', Spell = " & SpellStart & ", Delay = '" & _
+        Replace((delay.ToString), ",", ".") & "', Items = {item1 = " & HornID & ",item2 = " & RelicID & _
+        ",item3 = " & AncientID & ",item4 = " & SilverfangID & "," & "item5 = " & KindlegemID & ",item6 = " & _
+        AvariceID & ",item7 = " & CodexID & ",item8 = " & TearID & ",item9 = " & ZealID & ",item10 = " & SheenID & ",item11 = " & PhageID & ",item12 = " & _
+        SeekID & ",item13 = " & RevolverID & ",item14 = " & LifestealID & ",item15 = " & BrutalizerID & ",item16 = " & LanternID & ",item17 = " & _
+        HexdrinkerID & ",item18 = " & StingerID & ",item19 = " & ChaliceID & ",item20 = " & ArmorID & ",item21 = " & IdolID & ",item22 = " & JungleID & ",item23 = " & BerserkerID & ",item24 = " & SwiftnessID & ",item25 = " & SorcererID & ",item26 = " & _
+        NinjaID & ",item27 = " & MercuryID & ",item28 = " & MobilityID & ",item29 = " & IonianID & ",item30 = " & BootsID & ",item31 = " & ShieldID & ",item32 = " & _
+        BladeID & ",item33 = " & RingID & ",item34 = " & SwordID & "" & _
+        ",item35 = " & AmpID & ",item36 = " & OracleID & ",item37 = " & HPelixirID & ",item38 = " & MPelixirID & ",item39 = " & HPpot1ID & ",item40 = " & HPpot2ID & ",item41 = " & HPpot3ID & ",item42 = " & HPpot4ID & ",item43 = " & HPpot5ID & ",item44 = " & MPpot1ID & ",item45 = " & MPpot2ID & ",item46 = " & MPpot3ID & ",item47 = " & MPpot4ID & ",item48 = " & MPpot5ID & "}" & _
+        ", mapindex = " & MapIndex & "}"
+        ' The file is written only when this button is clicked. Changing a checkbox or radio
+        ' button changes nothing on disk until then.
+        My.Computer.FileSystem.WriteAllText(SavePath, output, False)
+        Form3.Show()
+    End Sub
+    ''' <summary>
+    ''' Indexes 1 to 4 map to the four spell slots in order, so the combo box items must keep that
+    ''' order. Index 0, and -1 when nothing is selected, give "None".
+    ''' </summary>
+    Private Sub StartingSpellBox_SelectedIndexChanged(sender As Object, e As EventArgs) Handles StartingSpellBox.SelectedIndexChanged
+        If StartingSpellBox.SelectedIndex = 1 Then
+            SpellStart = "_Q"
+        ElseIf StartingSpellBox.SelectedIndex = 2 Then
+            SpellStart = "_W"
+        ElseIf StartingSpellBox.SelectedIndex = 3 Then
+            SpellStart = "_E"
+        ElseIf StartingSpellBox.SelectedIndex = 4 Then
+            SpellStart = "_R"
+        Else
+            SpellStart = "None"
+        End If
+    End Sub
+End Class

@@ -1,0 +1,4 @@
+Partial Class HowlingAbyss
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class SummonersRift
+    Inherits System.Windows.Forms.Form
+
+End Class
