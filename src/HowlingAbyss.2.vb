@@ -380,4 +380,39 @@ Partial Public Class HowlingAbyss
             SpellStart = "None"
         End If
     End Sub
+    ''' <summary>
+    ''' Switches back to the Summoner's Rift form in the same place on screen.
+    ''' </summary>
+    Private Sub Label2_Click(sender As Object, e As EventArgs)
+        SummonersRift.Location = Me.Location
+        SummonersRift.Opacity = 0
+        SummonersRift.Show()
+        fade_out()
+        fade_in(SummonersRift)
+        Me.Close()
+    End Sub
+    Private Sub fade_out()
+        For level As Integer = 90 To 0 Step -10
+            Me.Opacity = level / 100
+            Me.Refresh()
+            Threading.Thread.Sleep(15)
+        Next
+    End Sub
+    Private Sub fade_in(ByVal form As Form)
+        For level As Integer = 10 To 100 Step 10
+            form.Opacity = level / 100
+            form.Refresh()
+            Threading.Thread.Sleep(15)
+        Next
+    End Sub
+    ''' <summary>
+    ''' Sums every cost field and sets the gold that remains. Potions, elixirs and Oracle make up
+    ''' TotalPotCost; every other item is in TotalItemCost.
+    ''' </summary>
+    Sub TotalCostCalc()
+        TotalPotCost = HPpot1Cost + HPpot2Cost + HPpot3Cost + HPpot4Cost + HPpot5Cost + MPpot1Cost + MPpot2Cost + MPpot3Cost + MPpot4Cost + MPpot5Cost + HPelixirCost + MPelixirCost + OracleCost
+        TotalItemCost = TearCost + CodexCost + AvariceCost + KindlegemCost + SilverfangCost + AncientCost + RelicCost + HornCost + ZealCost + SheenCost + PhageCost + SeekCost + RevolverCost + LifestealCost + BrutalizerCost + LanternCost + HexdrinkerCost + StingerCost + ChaliceCost + ArmorCost + IdolCost + JungleCost + BerserkerCost + SwiftnessCost + SorcererCost + NinjaCost + MercuryCost + MobilityCost + IonianCost + BootsCost + ShieldCost + BladeCost + RingCost + SwordCost + AmpCost
+        TotalCost = TotalPotCost + TotalItemCost
+        GoldRemainingNumb = GoldTotal - TotalCost
+    End Sub
 End Class

@@ -333,7 +333,7 @@ Partial Public Class SummonersRift
     ''' <summary>
     ''' Switches to the other map's form in the same place on screen.
     ''' </summary>
-    Private Sub Label3_Click(sender As Object, e As EventArgs)
+    Private Sub Label3_Click(sender As Object, e As EventArgs) Handles Label3.Click
         HowlingAbyss.Location = Me.Location
         ' Opacity starts at 0 so the new form is invisible the moment Show runs.
         HowlingAbyss.Opacity = 0
@@ -343,6 +343,28 @@ Partial Public Class SummonersRift
         ' Finished is set before Close so anything reading it once this form closes sees False.
         Finished = False
         Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Fades this form out through its Opacity.
+    ''' </summary>
+    Private Sub fade_out()
+        For level As Integer = 90 To 0 Step -10
+            Me.Opacity = level / 100
+            Me.Refresh()
+            Threading.Thread.Sleep(15)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Fades the given form in through its Opacity.
+    ''' </summary>
+    Private Sub fade_in(ByVal form As Form)
+        For level As Integer = 10 To 100 Step 10
+            form.Opacity = level / 100
+            form.Refresh()
+            Threading.Thread.Sleep(15)
+        Next
     End Sub
 
 
