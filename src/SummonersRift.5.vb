@@ -45,7 +45,7 @@ Partial Public Class SummonersRift
                 PWard2Cost = 0
                 PWard2.Checked = False
             Else
-                PWard2ID = "2044"
+                PWard2ID = "2043"
                 goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString
             End If
         Else
@@ -127,7 +127,7 @@ Partial Public Class SummonersRift
 
     End Sub
 
-    Private Sub StartingSpellBox_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub StartingSpellBox_SelectedIndexChanged(sender As Object, e As EventArgs) Handles StartingSpellBox.SelectedIndexChanged
 
         ' Index 0, and -1 when nothing is selected, both fall through to "None". Indices 1 to 4
         ' map to the four skill suffixes in order.
@@ -190,7 +190,7 @@ Partial Public Class SummonersRift
     End Sub
 
     Private Sub PWardi1_Click(sender As Object, e As EventArgs) Handles PWardi1.Click
-        checkShit(PWard2)
+        checkShit(PWard1)
     End Sub
 
     Private Sub Wardi3_Click(sender As Object, e As EventArgs) Handles Wardi3.Click
@@ -370,5 +370,238 @@ Partial Public Class SummonersRift
 
 #End Region
 
+
+    Private Sub Startinggold_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Startinggold.SelectedIndexChanged
+        ' The picks stay, so the label can go below zero when a smaller amount is chosen.
+        GoldTotal = Startinggold.SelectedItem
+        GoldRemainingNumb = GoldTotal - TotalPotCost - TotalWardCost - TotalItemCost
+        goldremaining.Text = "Gold remaining: " + GoldRemainingNumb.ToString
+    End Sub
+
+    ''' <summary>
+    ''' Unticks every item box, so that each box's own handler clears its cost and ID.
+    ''' </summary>
+    Private Sub Resetbtn_Click(sender As Object, e As EventArgs) Handles Resetbtn.Click
+        For Each box As MetroFramework.Controls.MetroCheckBox In MetroPanel6.Controls.OfType(Of MetroFramework.Controls.MetroCheckBox)()
+            box.Checked = False
+        Next
+    End Sub
+
+    Private Sub MetroButton1_Click(sender As Object, e As EventArgs) Handles MetroButton1.Click
+        Dim output As String
+        Dim SavePath As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\Bol\FSS.txt"
+        output = "return {X = " & positionx & ", Z = " & positiony & ", team = '" & team & "', Spell = " & SpellStart & ", Delay = '" & _
+        Replace((delay.ToString), ",", ".") & "', Items = {item1 = " & HPpot1ID & ",item2 = " & HPpot2ID & ",item3 = " & HPpot3ID & _
+        ",item4 = " & HPpot4ID & ",item5 = " & HPpot5ID & ",item6 = " & MPpot1ID & ",item7 = " & MPpot2ID & ",item8 = " & MPpot3ID & _
+        ",item9 = " & MPpot4ID & ",item10 = " & MPpot5ID & ",item11 = " & NWard1ID & ",item12 = " & NWard2ID & ",item13 = " & NWard3ID & _
+        ",item14 = " & PWard1ID & ",item15 = " & PWard2ID & ",item16 = " & MPelixirID & ",item17 = " & HPelixirID & ",item18 = " & WardTrinketID & _
+        ",item19 = " & ScanTrinketID & ",item20 = " & VisionTrinketID & ",item21 = " & DoransBladeID & ",item22 = " & DoransShieldID & _
+        ",item23 = " & DoransRingID & ",item24 = " & HunterMacheteID & ",item25 = " & RubyCrystalID & ",item26 = " & SapphireCrystalID & _
+        ",item27 = " & SpellsThiefID & ",item28 = " & RelicShieldID & ",item29 = " & AncientCoinID & ",item30 = " & LongSwordID & _
+        ",item31 = " & ClothArmorID & ",item32 = " & MagicResistStuffID & ",item33 = " & BootsID & ",item34 = " & BrofistID & _
+        ",item35 = " & AmptoneID & ",item36 = " & DaggerID & ",item37 = " & RejubeadID & ",item38 = " & ManaRegenStuffID & _
+        ",item39 = " & CrystalineFlaskID & "}" & _
+        ", mapindex = " & MapIndex & "}"
+        My.Computer.FileSystem.WriteAllText(SavePath, output, False)
+        Form3.Show()
+    End Sub
+
+    Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click
+        Application.Exit()
+    End Sub
+
+    Private Sub PictureBox4_Click(sender As Object, e As EventArgs) Handles PictureBox4.Click
+        Me.WindowState = FormWindowState.Minimized
+    End Sub
+
+    ''' <summary>
+    ''' Dragging the title panel with the left button moves the window as far as the pointer moves
+    ''' from where it was pressed.
+    ''' </summary>
+    Private Sub Panel1_MouseDown(sender As Object, e As MouseEventArgs) Handles Panel1.MouseDown
+        X = e.X
+        Y = e.Y
+    End Sub
+
+    Private Sub Panel1_MouseMove(sender As Object, e As MouseEventArgs) Handles Panel1.MouseMove
+        If e.Button = MouseButtons.Left Then
+            NewPoint = Me.Location
+            NewPoint.X += e.X - X
+            NewPoint.Y += e.Y - Y
+            Me.Location = NewPoint
+        End If
+    End Sub
+
+#Region "Positions"
+    ''' <summary>
+    ''' The fountains write expressions that the script evaluates, so the start is wherever the hero
+    ''' stands. Every other spot writes its place on the map, scaled from the picture to the map's
+    ''' 14800 units and rounded to 5. River spots keep the team that was last set.
+    ''' </summary>
+    Private Sub bluefountain_CheckedChanged(sender As Object, e As EventArgs) Handles bluefountain.CheckedChanged
+        If bluefountain.Checked = True Then
+            positionx = "myHero.x"
+            positiony = "myHero.z"
+            team = "blue"
+        End If
+    End Sub
+    Private Sub blueblue_CheckedChanged(sender As Object, e As EventArgs) Handles blueblue.CheckedChanged
+        If blueblue.Checked = True Then
+            positionx = "3430"
+            positiony = "7685"
+            team = "blue"
+        End If
+    End Sub
+    Private Sub blueblueprotection_CheckedChanged(sender As Object, e As EventArgs) Handles blueblueprotection.CheckedChanged
+        If blueblueprotection.Checked = True Then
+            positionx = "3945"
+            positiony = "9190"
+            team = "blue"
+        End If
+    End Sub
+    Private Sub bluebananabush_CheckedChanged(sender As Object, e As EventArgs) Handles bluebananabush.CheckedChanged
+        If bluebananabush.Checked = True Then
+            positionx = "5060"
+            positiony = "8515"
+            team = "blue"
+        End If
+    End Sub
+    Private Sub bluetop_CheckedChanged(sender As Object, e As EventArgs) Handles bluetop.CheckedChanged
+        If bluetop.Checked = True Then
+            positionx = "1675"
+            positiony = "10855"
+            team = "blue"
+        End If
+    End Sub
+    Private Sub bluemid_CheckedChanged(sender As Object, e As EventArgs) Handles bluemid.CheckedChanged
+        If bluemid.Checked = True Then
+            positionx = "6050"
+            positiony = "6335"
+            team = "blue"
+        End If
+    End Sub
+    Private Sub bluered_CheckedChanged(sender As Object, e As EventArgs) Handles bluered.CheckedChanged
+        If bluered.Checked = True Then
+            positionx = "7810"
+            positiony = "3325"
+            team = "blue"
+        End If
+    End Sub
+    Private Sub blueredbush_CheckedChanged(sender As Object, e As EventArgs) Handles blueredbush.CheckedChanged
+        If blueredbush.Checked = True Then
+            positionx = "8195"
+            positiony = "4415"
+            team = "blue"
+        End If
+    End Sub
+    Private Sub bluetribush_CheckedChanged(sender As Object, e As EventArgs) Handles bluetribush.CheckedChanged
+        If bluetribush.Checked = True Then
+            positionx = "10210"
+            positiony = "2910"
+            team = "blue"
+        End If
+    End Sub
+    Private Sub bluebot_CheckedChanged(sender As Object, e As EventArgs) Handles bluebot.CheckedChanged
+        If bluebot.Checked = True Then
+            positionx = "10125"
+            positiony = "1245"
+            team = "blue"
+        End If
+    End Sub
+    Private Sub redfountain_CheckedChanged(sender As Object, e As EventArgs) Handles redfountain.CheckedChanged
+        If redfountain.Checked = True Then
+            positionx = "myHero.x"
+            positiony = "myHero.z"
+            team = "red"
+        End If
+    End Sub
+    Private Sub redblue_CheckedChanged(sender As Object, e As EventArgs) Handles redblue.CheckedChanged
+        If redblue.Checked = True Then
+            positionx = "11370"
+            positiony = "6960"
+            team = "red"
+        End If
+    End Sub
+    Private Sub redblueprotect_CheckedChanged(sender As Object, e As EventArgs) Handles redblueprotect.CheckedChanged
+        If redblueprotect.Checked = True Then
+            positionx = "10810"
+            positiony = "5295"
+            team = "red"
+        End If
+    End Sub
+    Private Sub redbananabush_CheckedChanged(sender As Object, e As EventArgs) Handles redbananabush.CheckedChanged
+        If redbananabush.Checked = True Then
+            positionx = "9480"
+            positiony = "6335"
+            team = "red"
+        End If
+    End Sub
+    Private Sub redtop_CheckedChanged(sender As Object, e As EventArgs) Handles redtop.CheckedChanged
+        If redtop.Checked = True Then
+            positionx = "4760"
+            positiony = "13605"
+            team = "red"
+        End If
+    End Sub
+    Private Sub redmid_CheckedChanged(sender As Object, e As EventArgs) Handles redmid.CheckedChanged
+        If redmid.Checked = True Then
+            positionx = "8580"
+            positiony = "8465"
+            team = "red"
+        End If
+    End Sub
+    Private Sub redred_CheckedChanged(sender As Object, e As EventArgs) Handles redred.CheckedChanged
+        If redred.Checked = True Then
+            positionx = "7080"
+            positiony = "11270"
+            team = "red"
+        End If
+    End Sub
+    Private Sub redredbush_CheckedChanged(sender As Object, e As EventArgs) Handles redredbush.CheckedChanged
+        If redredbush.Checked = True Then
+            positionx = "6480"
+            positiony = "10280"
+            team = "red"
+        End If
+    End Sub
+    Private Sub redtribush_CheckedChanged(sender As Object, e As EventArgs) Handles redtribush.CheckedChanged
+        If redtribush.Checked = True Then
+            positionx = "4720"
+            positiony = "11685"
+            team = "red"
+        End If
+    End Sub
+    Private Sub redbot_CheckedChanged(sender As Object, e As EventArgs) Handles redbot.CheckedChanged
+        If redbot.Checked = True Then
+            positionx = "13085"
+            positiony = "4050"
+            team = "red"
+        End If
+    End Sub
+    Private Sub rivertop_CheckedChanged(sender As Object, e As EventArgs) Handles rivertop.CheckedChanged
+        If rivertop.Checked = True Then
+            positionx = "3390"
+            positiony = "11060"
+        End If
+    End Sub
+    Private Sub riverbaronbush_CheckedChanged(sender As Object, e As EventArgs) Handles riverbaronbush.CheckedChanged
+        If riverbaronbush.Checked = True Then
+            positionx = "5275"
+            positiony = "9245"
+        End If
+    End Sub
+    Private Sub riverdrakebush_CheckedChanged(sender As Object, e As EventArgs) Handles riverdrakebush.CheckedChanged
+        If riverdrakebush.Checked = True Then
+            positionx = "9265"
+            positiony = "5555"
+        End If
+    End Sub
+    Private Sub riverbotbush_CheckedChanged(sender As Object, e As EventArgs) Handles riverbotbush.CheckedChanged
+        If riverbotbush.Checked = True Then
+            positionx = "11410"
+            positiony = "3480"
+        End If
+    End Sub
+#End Region
 
 End Class
