@@ -6,7 +6,7 @@ Partial Public Class HowlingAbyss
     ''' left, adding 35 gives -15 and the pick is rejected. The ID is set only when the budget
     ''' holds, so a rejected pick never reaches the output.
     ''' </summary>
-    Private Sub HPpot5Box_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub HPpot5Box_CheckedChanged(sender As Object, e As EventArgs) Handles HPpot5Box.CheckedChanged
         If HPpot5Box.Checked = True Then
             HPpot5Cost = 35
             TotalCostCalc()
@@ -26,7 +26,7 @@ Partial Public Class HowlingAbyss
             goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString
         End If
     End Sub
-    Private Sub MPpot1Box_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub MPpot1Box_CheckedChanged(sender As Object, e As EventArgs) Handles MPpot1Box.CheckedChanged
         If MPpot1Box.Checked = True Then
             MPpot1Cost = 35
             TotalCostCalc()
@@ -45,7 +45,7 @@ Partial Public Class HowlingAbyss
             goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString
         End If
     End Sub
-    Private Sub MPpot2Box_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub MPpot2Box_CheckedChanged(sender As Object, e As EventArgs) Handles MPpot2Box.CheckedChanged
         If MPpot2Box.Checked = True Then
             MPpot2Cost = 35
             TotalCostCalc()
@@ -64,7 +64,7 @@ Partial Public Class HowlingAbyss
             goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString
         End If
     End Sub
-    Private Sub MPpot3Box_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub MPpot3Box_CheckedChanged(sender As Object, e As EventArgs) Handles MPpot3Box.CheckedChanged
         If MPpot3Box.Checked = True Then
             MPpot3Cost = 35
             TotalCostCalc()
@@ -262,22 +262,22 @@ Partial Public Class HowlingAbyss
     Private Sub HPpot2_Click(sender As Object, e As EventArgs) Handles HPpot2.Click
         checkShit(HPpot2Box)
     End Sub
-    Private Sub HPpot3_Click(sender As Object, e As EventArgs)
+    Private Sub HPpot3_Click(sender As Object, e As EventArgs) Handles HPpot3.Click
         checkShit(HPpot3Box)
     End Sub
-    Private Sub HPpot4_Click(sender As Object, e As EventArgs)
+    Private Sub HPpot4_Click(sender As Object, e As EventArgs) Handles HPpot4.Click
         checkShit(HPpot4Box)
     End Sub
-    Private Sub HPpot5_Click(sender As Object, e As EventArgs)
+    Private Sub HPpot5_Click(sender As Object, e As EventArgs) Handles HPpot5.Click
         checkShit(HPpot5Box)
     End Sub
-    Private Sub MPpot1_Click(sender As Object, e As EventArgs)
+    Private Sub MPpot1_Click(sender As Object, e As EventArgs) Handles MPpot1.Click
         checkShit(MPpot1Box)
     End Sub
-    Private Sub MPpot2_Click(sender As Object, e As EventArgs)
+    Private Sub MPpot2_Click(sender As Object, e As EventArgs) Handles MPpot2.Click
         checkShit(MPpot2Box)
     End Sub
-    Private Sub MPpot3_Click(sender As Object, e As EventArgs)
+    Private Sub MPpot3_Click(sender As Object, e As EventArgs) Handles MPpot3.Click
         checkShit(MPpot3Box)
     End Sub
     Private Sub MPpot4_Click(sender As Object, e As EventArgs) Handles MPpot4.Click
@@ -290,7 +290,7 @@ Partial Public Class HowlingAbyss
     ''' When a radio button is unchecked it also raises CheckedChanged. Only the button being
     ''' checked writes the values, so the order of the two events does not matter.
     ''' </summary>
-    Private Sub BlueFountain_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub BlueFountain_CheckedChanged(sender As Object, e As EventArgs) Handles BlueFountain.CheckedChanged
         If BlueFountain.Checked = True Then
             ' The fountain spots write expressions, not numbers. The script evaluates them, so the
             ' start is wherever the hero stands. The other spots use fixed coordinates.
@@ -299,21 +299,21 @@ Partial Public Class HowlingAbyss
             team = "blue"
         End If
     End Sub
-    Private Sub BlueTower_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub BlueTower_CheckedChanged(sender As Object, e As EventArgs) Handles BlueTower.CheckedChanged
         If BlueTower.Checked = True Then
             positionx = "5085"
             positiony = "5085"
             team = "blue"
         End If
     End Sub
-    Private Sub BlueBush_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub BlueBush_CheckedChanged(sender As Object, e As EventArgs) Handles BlueBush.CheckedChanged
         If BlueBush.Checked = True Then
             positionx = "5980"
             positiony = "6455"
             team = "blue"
         End If
     End Sub
-    Private Sub PurpleBush_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub PurpleBush_CheckedChanged(sender As Object, e As EventArgs) Handles PurpleBush.CheckedChanged
         If PurpleBush.Checked = True Then
             positionx = "6390"
             positiony = "6835"
@@ -322,14 +322,14 @@ Partial Public Class HowlingAbyss
             team = "red"
         End If
     End Sub
-    Private Sub PurpleTower_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub PurpleTower_CheckedChanged(sender As Object, e As EventArgs) Handles PurpleTower.CheckedChanged
         If PurpleTower.Checked = True Then
             positionx = "7615"
             positiony = "7615"
             team = "red"
         End If
     End Sub
-    Private Sub PurpleFountain_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub PurpleFountain_CheckedChanged(sender As Object, e As EventArgs) Handles PurpleFountain.CheckedChanged
         If PurpleFountain.Checked = True Then
             positionx = "myHero.x"
             positiony = "myHero.y"
@@ -378,6 +378,41 @@ Partial Public Class HowlingAbyss
             SpellStart = "_R"
         Else
             SpellStart = "None"
+        End If
+    End Sub
+    Private Sub MetroTrackBar1_Scroll(sender As Object, e As ScrollEventArgs) Handles MetroTrackBar1.Scroll
+        delay = MetroTrackBar1.Value / 100
+        DelayValue.Text = "Delay: " & delay & " second(s)"
+    End Sub
+    Private Sub Startinggold_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Startinggold.SelectedIndexChanged
+        GoldTotal = CInt(Startinggold.SelectedItem)
+        TotalCostCalc()
+        goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString
+    End Sub
+    ''' <summary>
+    ''' Unticks every item box, so that each box's own handler clears its cost and ID.
+    ''' </summary>
+    Private Sub Resetbtn_Click(sender As Object, e As EventArgs) Handles Resetbtn.Click
+        For Each box As MetroFramework.Controls.MetroCheckBox In MetroPanel6.Controls.OfType(Of MetroFramework.Controls.MetroCheckBox)()
+            box.Checked = False
+        Next
+    End Sub
+    Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click
+        Application.Exit()
+    End Sub
+    Private Sub PictureBox4_Click(sender As Object, e As EventArgs) Handles PictureBox4.Click
+        Me.WindowState = FormWindowState.Minimized
+    End Sub
+    Private Sub Panel1_MouseDown(sender As Object, e As MouseEventArgs) Handles Panel1.MouseDown
+        X = e.X
+        Y = e.Y
+    End Sub
+    Private Sub Panel1_MouseMove(sender As Object, e As MouseEventArgs) Handles Panel1.MouseMove
+        If e.Button = MouseButtons.Left Then
+            NewPoint = Me.Location
+            NewPoint.X += e.X - X
+            NewPoint.Y += e.Y - Y
+            Me.Location = NewPoint
         End If
     End Sub
     ''' <summary>

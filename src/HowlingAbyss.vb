@@ -278,7 +278,7 @@ Partial Public Class HowlingAbyss
                 ChaliceBox.Checked = False
             Else
 
-                ChaliceID = "3070"
+                ChaliceID = "3028"
                 goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString()
             End If
         Else
@@ -796,7 +796,7 @@ Partial Public Class HowlingAbyss
                 OracleBox.Checked = False
             Else
 
-                OracleID = "2004"
+                OracleID = "2047"
                 goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString()
             End If
         Else
@@ -896,7 +896,7 @@ Partial Public Class HowlingAbyss
     ''' <summary>
     ''' Fourth potion slot, with the same 35 cost and "2003" id pattern as the other three.
     ''' </summary>
-    Private Sub HPpot4Box_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub HPpot4Box_CheckedChanged(sender As Object, e As EventArgs) Handles HPpot4Box.CheckedChanged
         If HPpot4Box.Checked Then
             ' Each potion slot adds 35 on its own, so four ticked slots come to 140 gold in total.
             HPpot4Cost = 35
@@ -916,6 +916,186 @@ Partial Public Class HowlingAbyss
             HPpot4Cost = 0
 
             HPpot4ID = "nil"
+            TotalCostCalc()
+            goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString()
+        End If
+    End Sub
+
+    Private Sub TearBox_CheckedChanged(sender As Object, e As EventArgs) Handles TearBox.CheckedChanged
+        If TearBox.Checked Then
+            TearCost = 720
+            TotalCostCalc()
+            If GoldRemainingNumb < 0 Then
+                Form2.Show()
+                TearCost = 0
+                TearBox.Checked = False
+            Else
+                TearID = "3070"
+                goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString()
+            End If
+        Else
+            TearCost = 0
+            TearID = "nil"
+            TotalCostCalc()
+            goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString()
+        End If
+    End Sub
+
+    Private Sub CodexB_CheckedChanged(sender As Object, e As EventArgs) Handles CodexB.CheckedChanged
+        If CodexB.Checked Then
+            CodexCost = 820
+            TotalCostCalc()
+            If GoldRemainingNumb < 0 Then
+                Form2.Show()
+                CodexCost = 0
+                CodexB.Checked = False
+            Else
+                CodexID = "3108"
+                goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString()
+            End If
+        Else
+            CodexCost = 0
+            CodexID = "nil"
+            TotalCostCalc()
+            goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString()
+        End If
+    End Sub
+
+    Private Sub AvariceBox_CheckedChanged(sender As Object, e As EventArgs) Handles AvariceBox.CheckedChanged
+        If AvariceBox.Checked Then
+            AvariceCost = 800
+            TotalCostCalc()
+            If GoldRemainingNumb < 0 Then
+                Form2.Show()
+                AvariceCost = 0
+                AvariceBox.Checked = False
+            Else
+                AvariceID = "3093"
+                goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString()
+            End If
+        Else
+            AvariceCost = 0
+            AvariceID = "nil"
+            TotalCostCalc()
+            goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString()
+        End If
+    End Sub
+
+    Private Sub KindlegemBox_CheckedChanged(sender As Object, e As EventArgs) Handles KindlegemBox.CheckedChanged
+        If KindlegemBox.Checked Then
+            KindlegemCost = 850
+            TotalCostCalc()
+            If GoldRemainingNumb < 0 Then
+                Form2.Show()
+                KindlegemCost = 0
+                KindlegemBox.Checked = False
+            Else
+                KindlegemID = "3067"
+                goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString()
+            End If
+        Else
+            KindlegemCost = 0
+            KindlegemID = "nil"
+            TotalCostCalc()
+            goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString()
+        End If
+    End Sub
+
+    Private Sub SilverfangBox_CheckedChanged(sender As Object, e As EventArgs) Handles SilverfangBox.CheckedChanged
+        If SilverfangBox.Checked Then
+            SilverfangCost = 865
+            TotalCostCalc()
+            If GoldRemainingNumb < 0 Then
+                Form2.Show()
+                SilverfangCost = 0
+                SilverfangBox.Checked = False
+            Else
+                SilverfangID = "3098"
+                goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString()
+            End If
+        Else
+            SilverfangCost = 0
+            SilverfangID = "nil"
+            TotalCostCalc()
+            goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString()
+        End If
+    End Sub
+
+    Private Sub AncientUpBox_CheckedChanged(sender As Object, e As EventArgs) Handles AncientUpBox.CheckedChanged
+        If AncientUpBox.Checked Then
+            AncientCost = 865
+            TotalCostCalc()
+            If GoldRemainingNumb < 0 Then
+                Form2.Show()
+                AncientCost = 0
+                AncientUpBox.Checked = False
+            Else
+                AncientID = "3096"
+                goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString()
+            End If
+        Else
+            AncientCost = 0
+            AncientID = "nil"
+            TotalCostCalc()
+            goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString()
+        End If
+    End Sub
+
+    Private Sub RelicUpBox_CheckedChanged(sender As Object, e As EventArgs) Handles RelicUpBox.CheckedChanged
+        If RelicUpBox.Checked Then
+            RelicCost = 865
+            TotalCostCalc()
+            If GoldRemainingNumb < 0 Then
+                Form2.Show()
+                RelicCost = 0
+                RelicUpBox.Checked = False
+            Else
+                RelicID = "3097"
+                goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString()
+            End If
+        Else
+            RelicCost = 0
+            RelicID = "nil"
+            TotalCostCalc()
+            goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString()
+        End If
+    End Sub
+
+    Private Sub HornBox_CheckedChanged(sender As Object, e As EventArgs) Handles HornBox.CheckedChanged
+        If HornBox.Checked Then
+            HornCost = 1000
+            TotalCostCalc()
+            If GoldRemainingNumb < 0 Then
+                Form2.Show()
+                HornCost = 0
+                HornBox.Checked = False
+            Else
+                HornID = "2051"
+                goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString()
+            End If
+        Else
+            HornCost = 0
+            HornID = "nil"
+            TotalCostCalc()
+            goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString()
+        End If
+    End Sub
+
+    Private Sub ZealBox_CheckedChanged(sender As Object, e As EventArgs) Handles ZealBox.CheckedChanged
+        If ZealBox.Checked Then
+            ZealCost = 1100
+            TotalCostCalc()
+            If GoldRemainingNumb < 0 Then
+                Form2.Show()
+                ZealCost = 0
+                ZealBox.Checked = False
+            Else
+                ZealID = "3086"
+                goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString()
+            End If
+        Else
+            ZealCost = 0
+            ZealID = "nil"
             TotalCostCalc()
             goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString()
         End If

@@ -373,7 +373,7 @@ Partial Public Class SummonersRift
 
     Private Sub Startinggold_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Startinggold.SelectedIndexChanged
         ' The picks stay, so the label can go below zero when a smaller amount is chosen.
-        GoldTotal = Startinggold.SelectedItem
+        GoldTotal = CInt(Startinggold.SelectedItem)
         GoldRemainingNumb = GoldTotal - TotalPotCost - TotalWardCost - TotalItemCost
         goldremaining.Text = "Gold remaining: " + GoldRemainingNumb.ToString
     End Sub
