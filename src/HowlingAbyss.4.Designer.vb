@@ -1,4 +1,0 @@
-Partial Class HowlingAbyss
-    Inherits System.Windows.Forms.Form
-
-End Class

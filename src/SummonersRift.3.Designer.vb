@@ -1,4 +1,0 @@
-Partial Class SummonersRift
-    Inherits System.Windows.Forms.Form
-
-End Class
