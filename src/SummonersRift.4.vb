@@ -3,10 +3,6 @@ Imports MetroFramework
 Partial Public Class SummonersRift
     Inherits System.Windows.Forms.Form
 
-    ' Price variables
-
-    ' ID variables
-
 #Region "items"
     ''' <summary>
     ''' All handlers below follow the same pattern. Store the price, rebuild all three totals, and

@@ -1,20 +1,6 @@
 Partial Public Class SummonersRift
     Inherits System.Windows.Forms.Form
 
-
-    'Pot costs
-
-    'Ward costs
-
-
-    'Random potions
-
-    ' =========================================================
-    '              S U M M O N E R S   R I F T
-    ' ---------------------------------------------------------
-    '               C H A M P I O N   C O S T
-    ' =========================================================
-
     ''' <summary>
     ''' Each handler sets or clears its own cost first and then rebuilds all three totals from every
     ''' cost field, so the result never drifts. Each cost field must hold 0 while its box is
