@@ -1101,4 +1101,134 @@ Partial Public Class HowlingAbyss
         End If
     End Sub
 
+    ''' <summary>
+    ''' The cost is set before TotalCostCalc so the new item is counted. For example, with 20 gold
+    ''' left, adding 35 gives -15 and the pick is rejected. The ID is set only when the budget
+    ''' holds, so a rejected pick never reaches the output.
+    ''' </summary>
+    Private Sub HPpot5Box_CheckedChanged(sender As Object, e As EventArgs) Handles HPpot5Box.CheckedChanged
+        If HPpot5Box.Checked = True Then
+            HPpot5Cost = 35
+            TotalCostCalc()
+            If GoldRemainingNumb < 0 Then
+                Form2.Show()
+                HPpot5Cost = 0
+                HPpot5Box.Checked = False
+            Else
+                HPpot5ID = "2003"
+                goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString
+            End If
+        Else
+            HPpot5Cost = 0
+            ' "nil" is written unquoted, so the script sees no item in this slot.
+            HPpot5ID = "nil"
+            TotalCostCalc()
+            goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString
+        End If
+    End Sub
+    Private Sub MPpot1Box_CheckedChanged(sender As Object, e As EventArgs) Handles MPpot1Box.CheckedChanged
+        If MPpot1Box.Checked = True Then
+            MPpot1Cost = 35
+            TotalCostCalc()
+            If GoldRemainingNumb < 0 Then
+                Form2.Show()
+                MPpot1Cost = 0
+                MPpot1Box.Checked = False
+            Else
+                MPpot1ID = "2004"
+                goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString
+            End If
+        Else
+            MPpot1Cost = 0
+            MPpot1ID = "nil"
+            TotalCostCalc()
+            goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString
+        End If
+    End Sub
+    Private Sub MPpot2Box_CheckedChanged(sender As Object, e As EventArgs) Handles MPpot2Box.CheckedChanged
+        If MPpot2Box.Checked = True Then
+            MPpot2Cost = 35
+            TotalCostCalc()
+            If GoldRemainingNumb < 0 Then
+                Form2.Show()
+                MPpot2Cost = 0
+                MPpot2Box.Checked = False
+            Else
+                MPpot2ID = "2004"
+                goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString
+            End If
+        Else
+            MPpot2Cost = 0
+            MPpot2ID = "nil"
+            TotalCostCalc()
+            goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString
+        End If
+    End Sub
+    Private Sub MPpot3Box_CheckedChanged(sender As Object, e As EventArgs) Handles MPpot3Box.CheckedChanged
+        If MPpot3Box.Checked = True Then
+            MPpot3Cost = 35
+            TotalCostCalc()
+            If GoldRemainingNumb < 0 Then
+                Form2.Show()
+                MPpot3Cost = 0
+                MPpot3Box.Checked = False
+            Else
+                MPpot3ID = "2004"
+                goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString
+            End If
+        Else
+            MPpot3Cost = 0
+            MPpot3ID = "nil"
+            TotalCostCalc()
+            goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString
+        End If
+    End Sub
+    ''' <summary>
+    ''' All potion slots share the same cost and the same ID per kind. Each box is a separate slot,
+    ''' so checking two boxes buys two potions.
+    ''' </summary>
+    Private Sub MPpot4Box_CheckedChanged(sender As Object, e As EventArgs) Handles MPpot4Box.CheckedChanged
+        If MPpot4Box.Checked = True Then
+            MPpot4Cost = 35
+            TotalCostCalc()
+            If GoldRemainingNumb < 0 Then
+                Form2.Show()
+                ' The cost is cleared before the box is unchecked. Unchecking raises
+                ' CheckedChanged again, and the Else branch then recomputes the total without this
+                ' item.
+                MPpot4Cost = 0
+                ' This re-entry also sets the ID to "nil" and refreshes the label, so this branch
+                ' does no label update of its own.
+                MPpot4Box.Checked = False
+            Else
+                MPpot4ID = "2004"
+                goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString
+            End If
+        Else
+            MPpot4Cost = 0
+            MPpot4ID = "nil"
+            TotalCostCalc()
+            goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString
+        End If
+    End Sub
+    Private Sub MPpot5Box_CheckedChanged(sender As Object, e As EventArgs) Handles MPpot5Box.CheckedChanged
+        If MPpot5Box.Checked = True Then
+            MPpot5Cost = 35
+            TotalCostCalc()
+            If GoldRemainingNumb < 0 Then
+                Form2.Show()
+                MPpot5Cost = 0
+                MPpot5Box.Checked = False
+            Else
+                MPpot5ID = "2004"
+                goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString
+            End If
+        Else
+            MPpot5Cost = 0
+            MPpot5ID = "nil"
+            TotalCostCalc()
+            goldremaining.Text = "Gold remaining: " & GoldRemainingNumb.ToString
+        End If
+    End Sub
+
 End Class
