@@ -1,5 +1,4 @@
 Partial Public Class HowlingAbyss
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' The parameter is untyped, so Checked is looked up at run time and any control with that

@@ -1,5 +1,4 @@
 Partial Public Class HowlingAbyss
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Handler for the Sheen checkbox. Every item handler below follows the same flow, so any

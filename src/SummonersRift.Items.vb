@@ -1,5 +1,4 @@
 Partial Class SummonersRift
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Every cost box on this form follows the same pattern as this handler. A cost field holds its

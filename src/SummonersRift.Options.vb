@@ -1,5 +1,4 @@
 Partial Public Class SummonersRift
-    Inherits System.Windows.Forms.Form
 
     Private Sub StartingSpellBox_SelectedIndexChanged(sender As Object, e As EventArgs) Handles StartingSpellBox.SelectedIndexChanged
 
