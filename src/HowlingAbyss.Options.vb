@@ -5,156 +5,156 @@ Partial Public Class HowlingAbyss
     ''' property works. Setting Checked raises that box's CheckedChanged, so clicking an item
     ''' picture goes through the same budget check as clicking the box.
     ''' </summary>
-    Sub checkShit(stuff)
-        If stuff.checked = True Then
-            stuff.checked = False
+    Sub ToggleChecked(box)
+        If box.Checked = True Then
+            box.Checked = False
         Else
-            stuff.checked = True
+            box.Checked = True
         End If
     End Sub
     Private Sub Horn_Click(sender As Object, e As EventArgs) Handles Horn.Click
-        checkShit(HornBox)
+        ToggleChecked(HornBox)
     End Sub
     Private Sub RelicUp_Click(sender As Object, e As EventArgs) Handles RelicUp.Click
-        checkShit(RelicUpBox)
+        ToggleChecked(RelicUpBox)
     End Sub
     Private Sub AncientUp_Click(sender As Object, e As EventArgs) Handles AncientUp.Click
-        checkShit(AncientUpBox)
+        ToggleChecked(AncientUpBox)
     End Sub
     Private Sub Silverfang_Click(sender As Object, e As EventArgs) Handles Silverfang.Click
-        checkShit(SilverfangBox)
+        ToggleChecked(SilverfangBox)
     End Sub
     Private Sub Kindlegem_Click(sender As Object, e As EventArgs) Handles Kindlegem.Click
-        checkShit(KindlegemBox)
+        ToggleChecked(KindlegemBox)
     End Sub
     Private Sub Avarice_Click(sender As Object, e As EventArgs) Handles Avarice.Click
-        checkShit(AvariceBox)
+        ToggleChecked(AvariceBox)
     End Sub
     Private Sub Codex_Click(sender As Object, e As EventArgs) Handles Codex.Click
-        checkShit(CodexB)
+        ToggleChecked(CodexB)
     End Sub
     Private Sub Tear_Click(sender As Object, e As EventArgs) Handles Tear.Click
-        checkShit(TearBox)
+        ToggleChecked(TearBox)
     End Sub
     Private Sub Zeal_Click(sender As Object, e As EventArgs) Handles Zeal.Click
-        checkShit(ZealBox)
+        ToggleChecked(ZealBox)
     End Sub
     Private Sub Sheen_Click(sender As Object, e As EventArgs) Handles Sheen.Click
-        checkShit(SheenBox)
+        ToggleChecked(SheenBox)
     End Sub
     Private Sub Phage_Click(sender As Object, e As EventArgs) Handles Phage.Click
-        checkShit(PhageBox)
+        ToggleChecked(PhageBox)
     End Sub
     Private Sub Seek_Click(sender As Object, e As EventArgs) Handles Seek.Click
-        checkShit(SeekBox)
+        ToggleChecked(SeekBox)
     End Sub
     Private Sub Revolver_Click(sender As Object, e As EventArgs) Handles Revolver.Click
-        checkShit(RevolverBox)
+        ToggleChecked(RevolverBox)
     End Sub
     Private Sub Lifesteal_Click(sender As Object, e As EventArgs) Handles Lifesteal.Click
-        checkShit(LifestealBox)
+        ToggleChecked(LifestealBox)
     End Sub
     Private Sub Brutalizer_Click(sender As Object, e As EventArgs) Handles Brutalizer.Click
-        checkShit(BrutalizerBox)
+        ToggleChecked(BrutalizerBox)
     End Sub
     Private Sub Lantern_Click(sender As Object, e As EventArgs) Handles Lantern.Click
-        checkShit(LanternBox)
+        ToggleChecked(LanternBox)
     End Sub
     Private Sub Hexdrinker_Click(sender As Object, e As EventArgs) Handles Hexdrinker.Click
-        checkShit(HexdrinkerBox)
+        ToggleChecked(HexdrinkerBox)
     End Sub
     Private Sub Stinger_Click(sender As Object, e As EventArgs) Handles Stinger.Click
-        checkShit(StingerBox)
+        ToggleChecked(StingerBox)
     End Sub
     Private Sub Chalice_Click(sender As Object, e As EventArgs) Handles Chalice.Click
-        checkShit(ChaliceBox)
+        ToggleChecked(ChaliceBox)
     End Sub
     Private Sub Armor_Click(sender As Object, e As EventArgs) Handles Armor.Click
-        checkShit(ArmorBox)
+        ToggleChecked(ArmorBox)
     End Sub
     Private Sub Idol_Click(sender As Object, e As EventArgs) Handles Idol.Click
-        checkShit(IdolBox)
+        ToggleChecked(IdolBox)
     End Sub
     Private Sub Jungle_Click(sender As Object, e As EventArgs) Handles Jungle.Click
-        checkShit(JungleBox)
+        ToggleChecked(JungleBox)
     End Sub
     Private Sub Berserker_Click(sender As Object, e As EventArgs) Handles Berserker.Click
-        checkShit(BerserkerBox)
+        ToggleChecked(BerserkerBox)
     End Sub
     Private Sub Swiftness_Click(sender As Object, e As EventArgs) Handles Swiftness.Click
-        checkShit(SwiftnessBox)
+        ToggleChecked(SwiftnessBox)
     End Sub
     Private Sub Sorcerer_Click(sender As Object, e As EventArgs) Handles Sorcerer.Click
-        checkShit(SorcererBox)
+        ToggleChecked(SorcererBox)
     End Sub
     Private Sub Ninja_Click(sender As Object, e As EventArgs) Handles Ninja.Click
-        checkShit(NinjaBox)
+        ToggleChecked(NinjaBox)
     End Sub
     Private Sub Mercury_Click(sender As Object, e As EventArgs) Handles Mercury.Click
-        checkShit(MercuryBox)
+        ToggleChecked(MercuryBox)
     End Sub
     Private Sub Mobility_Click(sender As Object, e As EventArgs) Handles Mobility.Click
-        checkShit(MobilityBox)
+        ToggleChecked(MobilityBox)
     End Sub
     Private Sub Ionian_Click(sender As Object, e As EventArgs) Handles Ionian.Click
-        checkShit(IonianBox)
+        ToggleChecked(IonianBox)
     End Sub
     Private Sub Boots_Click(sender As Object, e As EventArgs) Handles Boots.Click
-        checkShit(BootsBox)
+        ToggleChecked(BootsBox)
     End Sub
     Private Sub Shield_Click(sender As Object, e As EventArgs) Handles Shield.Click
-        checkShit(ShieldBox)
+        ToggleChecked(ShieldBox)
     End Sub
     Private Sub Blade_Click(sender As Object, e As EventArgs) Handles Blade.Click
-        checkShit(BladeBox)
+        ToggleChecked(BladeBox)
     End Sub
     Private Sub Ring_Click(sender As Object, e As EventArgs) Handles Ring.Click
-        checkShit(RingBox)
+        ToggleChecked(RingBox)
     End Sub
     Private Sub Sword_Click(sender As Object, e As EventArgs) Handles Sword.Click
-        checkShit(SwordBox)
+        ToggleChecked(SwordBox)
     End Sub
     Private Sub Amp_Click(sender As Object, e As EventArgs) Handles Amp.Click
-        checkShit(AmpBox)
+        ToggleChecked(AmpBox)
     End Sub
     Private Sub Oracle_Click(sender As Object, e As EventArgs) Handles Oracle.Click
-        checkShit(OracleBox)
+        ToggleChecked(OracleBox)
     End Sub
     Private Sub HPelixir_Click(sender As Object, e As EventArgs) Handles HPelixir.Click
-        checkShit(HPelixirBox)
+        ToggleChecked(HPelixirBox)
     End Sub
     Private Sub MPelixir_Click(sender As Object, e As EventArgs) Handles MPelixir.Click
-        checkShit(MPelixirBox)
+        ToggleChecked(MPelixirBox)
     End Sub
     Private Sub HPpot1_Click(sender As Object, e As EventArgs) Handles HPpot1.Click
-        checkShit(HPpot1Box)
+        ToggleChecked(HPpot1Box)
     End Sub
     Private Sub HPpot2_Click(sender As Object, e As EventArgs) Handles HPpot2.Click
-        checkShit(HPpot2Box)
+        ToggleChecked(HPpot2Box)
     End Sub
     Private Sub HPpot3_Click(sender As Object, e As EventArgs) Handles HPpot3.Click
-        checkShit(HPpot3Box)
+        ToggleChecked(HPpot3Box)
     End Sub
     Private Sub HPpot4_Click(sender As Object, e As EventArgs) Handles HPpot4.Click
-        checkShit(HPpot4Box)
+        ToggleChecked(HPpot4Box)
     End Sub
     Private Sub HPpot5_Click(sender As Object, e As EventArgs) Handles HPpot5.Click
-        checkShit(HPpot5Box)
+        ToggleChecked(HPpot5Box)
     End Sub
     Private Sub MPpot1_Click(sender As Object, e As EventArgs) Handles MPpot1.Click
-        checkShit(MPpot1Box)
+        ToggleChecked(MPpot1Box)
     End Sub
     Private Sub MPpot2_Click(sender As Object, e As EventArgs) Handles MPpot2.Click
-        checkShit(MPpot2Box)
+        ToggleChecked(MPpot2Box)
     End Sub
     Private Sub MPpot3_Click(sender As Object, e As EventArgs) Handles MPpot3.Click
-        checkShit(MPpot3Box)
+        ToggleChecked(MPpot3Box)
     End Sub
     Private Sub MPpot4_Click(sender As Object, e As EventArgs) Handles MPpot4.Click
-        checkShit(MPpot4Box)
+        ToggleChecked(MPpot4Box)
     End Sub
     Private Sub MPpot5_Click(sender As Object, e As EventArgs) Handles MPpot5.Click
-        checkShit(MPpot5Box)
+        ToggleChecked(MPpot5Box)
     End Sub
     ''' <summary>
     ''' When a radio button is unchecked it also raises CheckedChanged. Only the button being

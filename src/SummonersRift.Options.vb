@@ -32,14 +32,14 @@ Partial Public Class SummonersRift
     ''' The parameter is untyped, so the Checked access is late-bound. This only compiles with
     ''' Option Strict Off, and it fails at run time if the object has no Checked property.
     ''' </summary>
-    Public Sub checkShit(stuff)
-        If stuff.checked Then
+    Public Sub ToggleChecked(box)
+        If box.Checked Then
             ' Setting Checked raises CheckStateChanged. A click on a picture therefore goes
             ' through the same budget check as ticking the box directly, and a refused purchase is
             ' unticked again.
-            stuff.checked = False
+            box.Checked = False
         Else
-            stuff.checked = True
+            box.Checked = True
         End If
     End Sub
 
@@ -47,160 +47,160 @@ Partial Public Class SummonersRift
     ''' Each picture click toggles its matching checkbox, so the picture and the box stay in step.
     ''' </summary>
     Private Sub Trinketward_Click(sender As Object, e As EventArgs) Handles Trinketward.Click
-        checkShit(WardTrinket)
+        ToggleChecked(WardTrinket)
     End Sub
 
     Private Sub BlueElixir_Click(sender As Object, e As EventArgs) Handles BlueElixir.Click
-        checkShit(MPelixir)
+        ToggleChecked(MPelixir)
     End Sub
 
     Private Sub RedElixiri_Click(sender As Object, e As EventArgs) Handles RedElixiri.Click
-        checkShit(HPelixir)
+        ToggleChecked(HPelixir)
     End Sub
 
     Private Sub PWardi2_Click(sender As Object, e As EventArgs) Handles PWardi2.Click
-        checkShit(PWard2)
+        ToggleChecked(PWard2)
     End Sub
 
     Private Sub PWardi1_Click(sender As Object, e As EventArgs) Handles PWardi1.Click
-        checkShit(PWard1)
+        ToggleChecked(PWard1)
     End Sub
 
     Private Sub Wardi3_Click(sender As Object, e As EventArgs) Handles Wardi3.Click
-        checkShit(NWard3)
+        ToggleChecked(NWard3)
     End Sub
 
     Private Sub Wardi1_Click(sender As Object, e As EventArgs) Handles Wardi1.Click
-        checkShit(NWard1)
+        ToggleChecked(NWard1)
     End Sub
 
     Private Sub MPpoti5_Click(sender As Object, e As EventArgs) Handles MPpoti5.Click
-        checkShit(MPpot5)
+        ToggleChecked(MPpot5)
     End Sub
 
     Private Sub MPpoti4_Click(sender As Object, e As EventArgs) Handles MPpoti4.Click
-        checkShit(MPpot4)
+        ToggleChecked(MPpot4)
     End Sub
 
     Private Sub MPpoti3_Click(sender As Object, e As EventArgs) Handles MPpoti3.Click
-        checkShit(MPpot3)
+        ToggleChecked(MPpot3)
     End Sub
 
     Private Sub MPpoti2_Click(sender As Object, e As EventArgs) Handles MPpoti2.Click
-        checkShit(MPpot2)
+        ToggleChecked(MPpot2)
     End Sub
 
     Private Sub MPpoti1_Click(sender As Object, e As EventArgs) Handles MPpoti1.Click
-        checkShit(MPpot1)
+        ToggleChecked(MPpot1)
     End Sub
 
     Private Sub HPpoti5_Click(sender As Object, e As EventArgs) Handles HPpoti5.Click
-        checkShit(HPpot5)
+        ToggleChecked(HPpot5)
     End Sub
 
     Private Sub HPpoti4_Click(sender As Object, e As EventArgs) Handles HPpoti4.Click
-        checkShit(HPpot4)
+        ToggleChecked(HPpot4)
     End Sub
 
     Private Sub HPpoti3_Click(sender As Object, e As EventArgs) Handles HPpoti3.Click
-        checkShit(HPpot3)
+        ToggleChecked(HPpot3)
     End Sub
 
     Private Sub HPpoti2_Click(sender As Object, e As EventArgs) Handles HPpoti2.Click
-        checkShit(HPpot2)
+        ToggleChecked(HPpot2)
     End Sub
 
     Private Sub HPpoti1_Click(sender As Object, e As EventArgs) Handles HPpoti1.Click
-        checkShit(HPpot1)
+        ToggleChecked(HPpot1)
     End Sub
 
 
     Private Sub Crysflask_Click(sender As Object, e As EventArgs) Handles Crysflask.Click
-        checkShit(CrystalineFlask)
+        ToggleChecked(CrystalineFlask)
     End Sub
 
     Private Sub manaregenthing_Click(sender As Object, e As EventArgs) Handles manaregenthing.Click
-        checkShit(ManaRegenStuff)
+        ToggleChecked(ManaRegenStuff)
     End Sub
 
     Private Sub rejubBead_Click(sender As Object, e As EventArgs) Handles rejubBead.Click
-        checkShit(Rejubead)
+        ToggleChecked(Rejubead)
     End Sub
 
     Private Sub ancient_Click(sender As Object, e As EventArgs) Handles ancient.Click
-        checkShit(AncientCoin)
+        ToggleChecked(AncientCoin)
     End Sub
 
     Private Sub LongS_Click(sender As Object, e As EventArgs) Handles LongS.Click
-        checkShit(Longsword)
+        ToggleChecked(Longsword)
     End Sub
 
     Private Sub ClothA_Click(sender As Object, e As EventArgs) Handles ClothA.Click
-        checkShit(Clotharmor)
+        ToggleChecked(Clotharmor)
     End Sub
 
     Private Sub MagicR_Click(sender As Object, e As EventArgs) Handles MagicR.Click
-        checkShit(MagicResistStuff)
+        ToggleChecked(MagicResistStuff)
     End Sub
 
     Private Sub botas_Click(sender As Object, e As EventArgs) Handles botas.Click
-        checkShit(Boots)
+        ToggleChecked(Boots)
     End Sub
 
     Private Sub brofis_Click(sender As Object, e As EventArgs) Handles brofis.Click
-        checkShit(Brofist)
+        ToggleChecked(Brofist)
     End Sub
 
     Private Sub Ampton_Click(sender As Object, e As EventArgs) Handles Ampton.Click
-        checkShit(Amptone)
+        ToggleChecked(Amptone)
     End Sub
 
     Private Sub adaga_Click(sender As Object, e As EventArgs) Handles adaga.Click
-        checkShit(Dagger)
+        ToggleChecked(Dagger)
     End Sub
 
     Private Sub Relic_Click(sender As Object, e As EventArgs) Handles Relic.Click
-        checkShit(RelicShield)
+        ToggleChecked(RelicShield)
     End Sub
 
     Private Sub SpellThief_Click(sender As Object, e As EventArgs) Handles SpellThief.Click
-        checkShit(SpellsThief)
+        ToggleChecked(SpellsThief)
     End Sub
 
     Private Sub SaphC_Click(sender As Object, e As EventArgs) Handles SaphC.Click
-        checkShit(SapphireCrystal)
+        ToggleChecked(SapphireCrystal)
     End Sub
 
     Private Sub RubyC_Click(sender As Object, e As EventArgs) Handles RubyC.Click
-        checkShit(RubyCrystal)
+        ToggleChecked(RubyCrystal)
     End Sub
 
     Private Sub hunter_Click(sender As Object, e As EventArgs) Handles hunter.Click
-        checkShit(HunterMachete)
+        ToggleChecked(HunterMachete)
     End Sub
 
     Private Sub doranring_Click(sender As Object, e As EventArgs) Handles doranring.Click
-        checkShit(DoransRing)
+        ToggleChecked(DoransRing)
     End Sub
 
     Private Sub doranshield_Click(sender As Object, e As EventArgs) Handles doranshield.Click
-        checkShit(DoransShield)
+        ToggleChecked(DoransShield)
     End Sub
 
     Private Sub doranblade_Click(sender As Object, e As EventArgs) Handles doranblade.Click
-        checkShit(DoransBlade)
+        ToggleChecked(DoransBlade)
     End Sub
 
     Private Sub ScryingOrb_Click(sender As Object, e As EventArgs) Handles ScryingOrb.Click
-        checkShit(VisionTrinket)
+        ToggleChecked(VisionTrinket)
     End Sub
 
     Private Sub RedTrinket_Click(sender As Object, e As EventArgs) Handles RedTrinket.Click
-        checkShit(ScanTrinket)
+        ToggleChecked(ScanTrinket)
     End Sub
 
     Private Sub Wardi2_Click(sender As Object, e As EventArgs) Handles Wardi2.Click
-        checkShit(NWard2)
+        ToggleChecked(NWard2)
     End Sub
 
     ''' <summary>
