@@ -782,7 +782,7 @@ Partial Public Class HowlingAbyss
     ''' The handler name differs from the box name. The Handles clause, not the name, ties it to
     ''' OracleBox.CheckedChanged.
     ''' </summary>
-    Private Sub Oracle_CheckedChanged(sender As Object, e As EventArgs) Handles OracleBox.CheckedChanged
+    Private Sub OracleBox_CheckedChanged(sender As Object, e As EventArgs) Handles OracleBox.CheckedChanged
         If OracleBox.Checked Then
             ' At 250, this fits whenever at least 250 gold is left before the tick.
             OracleCost = 250
