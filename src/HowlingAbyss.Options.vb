@@ -219,7 +219,7 @@ Partial Public Class HowlingAbyss
         ' script resolves them itself. The slots item1 to item48 are fixed positions: changing an
         ' item's slot or adding an item means the script's reading of the table has to match.
         output = "return {X = " & positionx & ", Z = " & positiony & ", team = '" & team & "', Spell = " & SpellStart & ", Delay = '" & _
-        Replace((delay.ToString), ",", ".") & "', Items = {item1 = " & HornID & ",item2 = " & RelicID & _
+        Replace(delay.ToString, ",", ".") & "', Items = {item1 = " & HornID & ",item2 = " & RelicID & _
         ",item3 = " & AncientID & ",item4 = " & SilverfangID & "," & "item5 = " & KindlegemID & ",item6 = " & _
         AvariceID & ",item7 = " & CodexID & ",item8 = " & TearID & ",item9 = " & ZealID & ",item10 = " & SheenID & ",item11 = " & PhageID & ",item12 = " & _
         SeekID & ",item13 = " & RevolverID & ",item14 = " & LifestealID & ",item15 = " & BrutalizerID & ",item16 = " & LanternID & ",item17 = " & _

@@ -264,7 +264,7 @@ Partial Public Class SummonersRift
         Dim output As String
         Dim SavePath As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\Bol\FSS.txt"
         output = "return {X = " & positionx & ", Z = " & positiony & ", team = '" & team & "', Spell = " & SpellStart & ", Delay = '" & _
-        Replace((delay.ToString), ",", ".") & "', Items = {item1 = " & HPpot1ID & ",item2 = " & HPpot2ID & ",item3 = " & HPpot3ID & _
+        Replace(delay.ToString, ",", ".") & "', Items = {item1 = " & HPpot1ID & ",item2 = " & HPpot2ID & ",item3 = " & HPpot3ID & _
         ",item4 = " & HPpot4ID & ",item5 = " & HPpot5ID & ",item6 = " & MPpot1ID & ",item7 = " & MPpot2ID & ",item8 = " & MPpot3ID & _
         ",item9 = " & MPpot4ID & ",item10 = " & MPpot5ID & ",item11 = " & NWard1ID & ",item12 = " & NWard2ID & ",item13 = " & NWard3ID & _
         ",item14 = " & PWard1ID & ",item15 = " & PWard2ID & ",item16 = " & MPelixirID & ",item17 = " & HPelixirID & ",item18 = " & WardTrinketID & _

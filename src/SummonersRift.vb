@@ -32,7 +32,7 @@ Partial Public Class SummonersRift
     ''' <summary>
     ''' Default starting gold. GoldRemainingNumb starts at 0, not at this value.
     ''' </summary>
-    Dim GoldTotal As Integer = (475)
+    Dim GoldTotal As Integer = 475
 
     'ItemCost
     Dim HPpot1Cost As Integer = 0
