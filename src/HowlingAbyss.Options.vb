@@ -220,12 +220,12 @@ Partial Public Class HowlingAbyss
         ' item's slot or adding an item means the script's reading of the table has to match.
         output = "return {X = " & positionx & ", Z = " & positiony & ", team = '" & team & "', Spell = " & SpellStart & ", Delay = '" & _
         Replace(delay.ToString, ",", ".") & "', Items = {item1 = " & HornID & ",item2 = " & RelicID & _
-        ",item3 = " & AncientID & ",item4 = " & SilverfangID & "," & "item5 = " & KindlegemID & ",item6 = " & _
+        ",item3 = " & AncientID & ",item4 = " & SilverfangID & ",item5 = " & KindlegemID & ",item6 = " & _
         AvariceID & ",item7 = " & CodexID & ",item8 = " & TearID & ",item9 = " & ZealID & ",item10 = " & SheenID & ",item11 = " & PhageID & ",item12 = " & _
         SeekID & ",item13 = " & RevolverID & ",item14 = " & LifestealID & ",item15 = " & BrutalizerID & ",item16 = " & LanternID & ",item17 = " & _
         HexdrinkerID & ",item18 = " & StingerID & ",item19 = " & ChaliceID & ",item20 = " & ArmorID & ",item21 = " & IdolID & ",item22 = " & JungleID & ",item23 = " & BerserkerID & ",item24 = " & SwiftnessID & ",item25 = " & SorcererID & ",item26 = " & _
         NinjaID & ",item27 = " & MercuryID & ",item28 = " & MobilityID & ",item29 = " & IonianID & ",item30 = " & BootsID & ",item31 = " & ShieldID & ",item32 = " & _
-        BladeID & ",item33 = " & RingID & ",item34 = " & SwordID & "" & _
+        BladeID & ",item33 = " & RingID & ",item34 = " & SwordID & _
         ",item35 = " & AmpID & ",item36 = " & OracleID & ",item37 = " & HPelixirID & ",item38 = " & MPelixirID & ",item39 = " & HPpot1ID & ",item40 = " & HPpot2ID & ",item41 = " & HPpot3ID & ",item42 = " & HPpot4ID & ",item43 = " & HPpot5ID & ",item44 = " & MPpot1ID & ",item45 = " & MPpot2ID & ",item46 = " & MPpot3ID & ",item47 = " & MPpot4ID & ",item48 = " & MPpot5ID & "}" & _
         ", mapindex = " & MapIndex & "}"
         ' The file is written only when this button is clicked. Changing a checkbox or radio
